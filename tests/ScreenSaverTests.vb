@@ -5,6 +5,8 @@ Public Class ScreenSaverTests
     Implements IDisposable
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    ' 屏保1's private due time T of the next switch.
+    Private Shared ReadOnly NextSwitch As FieldInfo = GetType(屏保1).GetField("T", Hidden)
 
     ' The program's default instances (My.Forms) on this thread.
     Private Shared ReadOnly Property Forms As 摸鱼屏保.My.MyProject.MyForms
@@ -32,13 +34,9 @@ Public Class ScreenSaverTests
 
     ' A Timer1 tick, made due first unless due is False.
     Private Shared Sub Tick(s As 屏保1, Optional due As Boolean = True)
-        If due Then GetType(屏保1).GetField("T", Hidden).SetValue(s, Now.AddSeconds(-1))
+        If due Then NextSwitch.SetValue(s, Now.AddSeconds(-1))
         GetType(屏保1).GetMethod("Timer1_Tick", Hidden).Invoke(s, {s.Timer1, EventArgs.Empty})
     End Sub
-
-    Private Shared Function DueTime(s As 屏保1) As Date
-        Return GetType(屏保1).GetField("T", Hidden).GetValue(s)
-    End Function
 
     Private Shared Function Shown(s As 屏保1) As String()
         Return s.Controls.OfType(Of PictureBox)().Where(Function(p) p.Visible).Select(Function(p) p.Name).OrderBy(Function(n) n).ToArray()
@@ -173,22 +171,22 @@ Public Class ScreenSaverTests
         Dim s = Open(4)
         Dim before = Now
         Tick(s, due:=False)
-        Assert.InRange(DueTime(s), before.AddSeconds(3), Now.AddSeconds(10))
+        Assert.InRange(CDate(NextSwitch.GetValue(s)), before.AddSeconds(3), Now.AddSeconds(10))
         Assert.Equal({"FBI警告1", "PictureBox1"}, Shown(s))
         before = Now
         Tick(s)
-        Assert.InRange(DueTime(s), before.AddSeconds(6), Now.AddSeconds(25))
+        Assert.InRange(CDate(NextSwitch.GetValue(s)), before.AddSeconds(6), Now.AddSeconds(25))
     End Sub
 
     <Fact>
     Public Sub NoSwitchWhileNeitherSlideshowIsShownAndTheDueTimeIsKept()
         Dim s = Open(4)
         s.PictureBox1.Visible = False
-        Dim due = Now.AddSeconds(-1)
-        GetType(屏保1).GetField("T", Hidden).SetValue(s, due)
+        Dim kept = Now.AddSeconds(-1)
+        NextSwitch.SetValue(s, kept)
         Tick(s, due:=False)
         Assert.Equal({"FBI警告1"}, Shown(s))
-        Assert.Equal(due, DueTime(s))
+        Assert.Equal(kept, CDate(NextSwitch.GetValue(s)))
     End Sub
 
     <Fact>
