@@ -1,25 +1,25 @@
 Public Class 屏保1
-    Dim T As Date
-    Dim L As Long
+    Dim 切换时间 As Date
+    Dim 间隔秒数 As Long
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Switching only happens while PictureBox1 or PictureBox2 is shown. T is kept while both
+        ' Switching only happens while PictureBox1 or PictureBox2 is shown. 切换时间 is kept while both
         ' are hidden.
         If PictureBox1.Visible = False And PictureBox2.Visible = False Then Exit Sub
-        ' T still holds the default Date value here, so the first switch is scheduled 3 to 10
+        ' 切换时间 still holds the default Date value here, so the first switch is scheduled 3 to 10
         ' seconds after this tick.
-        If T = #12:00:00 AM# Then
+        If 切换时间 = #12:00:00 AM# Then
             Randomize()
             ' Rnd returns [0,1), so this gives whole seconds 3 to 10. For example, Rnd 0.5 gives
             ' Int(7.0) = 7.
-            L = Int((10 - 3 + 1) * Rnd() + 3)
-            T = DateAdd(DateInterval.Second, L, Now)
+            间隔秒数 = Int((10 - 3 + 1) * Rnd() + 3)
+            切换时间 = DateAdd(DateInterval.Second, 间隔秒数, Now)
         End If
 
-        If Now >= T Then
+        If Now >= 切换时间 Then
             Randomize()
             ' Later delays are 6 to 25 seconds: Int(20 * Rnd + 6).
-            L = Int((25 - 6 + 1) * Rnd() + 6)
-            T = DateAdd(DateInterval.Second, L, Now)
+            间隔秒数 = Int((25 - 6 + 1) * Rnd() + 6)
+            切换时间 = DateAdd(DateInterval.Second, 间隔秒数, Now)
             ' PictureBox2 takes precedence if both are visible.
             If PictureBox2.Visible Then
                 ' The pictures cycle 1 to 8 and back to 1. If none is visible, nothing new is

@@ -5,8 +5,8 @@ Public Class ScreenSaverTests
     Implements IDisposable
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-    ' 屏保1's private due time T of the next switch.
-    Private Shared ReadOnly NextSwitch As FieldInfo = GetType(屏保1).GetField("T", Hidden)
+    ' 屏保1's private due time of the next switch, 切换时间.
+    Private Shared ReadOnly NextSwitch As FieldInfo = GetType(屏保1).GetField("切换时间", Hidden)
 
     ' The program's default instances (My.Forms) on this thread.
     Private Shared ReadOnly Property Forms As 摸鱼屏保.My.MyProject.MyForms
