@@ -25,73 +25,73 @@ Public Class 屏保1
                 ' The pictures cycle 1 to 8 and back to 1. If none is visible, nothing new is
                 ' shown.
                 If 蓝屏1.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏2.Visible = True
                 ElseIf 蓝屏2.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏3.Visible = True
                 ElseIf 蓝屏3.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏4.Visible = True
                 ElseIf 蓝屏4.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏5.Visible = True
                 ElseIf 蓝屏5.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏6.Visible = True
                 ElseIf 蓝屏6.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏7.Visible = True
                 ElseIf 蓝屏7.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏8.Visible = True
                 ElseIf 蓝屏8.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     蓝屏1.Visible = True
                 End If
             ElseIf PictureBox1.Visible Then
                 If FBI警告1.Visible Then
-                    调用()
-                    蓝屏调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
                     ' This branch also hides every blue-screen picture.
-                    FBI警告调用()
+                    隐藏FBI警告()
                     FBI警告2.Visible = True
                 ElseIf FBI警告2.Visible Then
-                    调用()
-                    蓝屏调用()
-                    FBI警告调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
+                    隐藏FBI警告()
                     FBI警告3.Visible = True
                 ElseIf FBI警告3.Visible Then
-                    调用()
-                    蓝屏调用()
-                    FBI警告调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
+                    隐藏FBI警告()
                     FBI警告4.Visible = True
                 ElseIf FBI警告4.Visible Then
-                    调用()
-                    蓝屏调用()
-                    FBI警告调用()
+                    隐藏加载和图片()
+                    隐藏蓝屏()
+                    隐藏FBI警告()
                     FBI警告1.Visible = True
                 End If
             End If
         End If
     End Sub
 
-    Private Sub FBI警告调用()
+    Private Sub 隐藏FBI警告()
         FBI警告1.Visible = False
         FBI警告2.Visible = False
         FBI警告3.Visible = False
         FBI警告4.Visible = False
     End Sub
 
-    Private Sub 蓝屏调用()
+    Private Sub 隐藏蓝屏()
         蓝屏1.Visible = False
         蓝屏2.Visible = False
         蓝屏3.Visible = False
@@ -102,7 +102,7 @@ Public Class 屏保1
         蓝屏8.Visible = False
     End Sub
 
-    Private Sub 调用()
+    Private Sub 隐藏加载和图片()
 
         PictureBox3.Visible = False
         PictureBox4.Visible = False
