@@ -7,7 +7,7 @@ Public Class 屏保1
         If PictureBox1.Visible = False And PictureBox2.Visible = False Then Exit Sub
         ' 切换时间 still holds the default Date value here, so the first switch is scheduled 3 to 10
         ' seconds after this tick.
-        If 切换时间 = #12:00:00 AM# Then
+        If 切换时间 = Date.MinValue Then
             Randomize()
             ' Rnd returns [0,1), so this gives whole seconds 3 to 10. For example, Rnd 0.5 gives
             ' Int(7.0) = 7.
@@ -117,7 +117,7 @@ Public Class 屏保1
 版本：2.0
 作者：示例作者
 微信：example_user
-下载：https://downloads.example/screensaver 密码:PASSWORD", 0, "仰天大笑出门去，我辈岂是打工人")
+下载：https://downloads.example/screensaver 密码:PASSWORD", MsgBoxStyle.OkOnly, "仰天大笑出门去，我辈岂是打工人")
     End Sub
 
     Private Sub 停止ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 停止ToolStripMenuItem.Click
